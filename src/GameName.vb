@@ -1,0 +1,69 @@
+Public Class GameName
+    ''' <summary>
+    ''' Name entry screen. Go or Enter passes the name on and opens the main menu.
+    ''' </summary>
+    Dim Name1 As String
+    Private Sub GoButton_Click(sender As Object, e As EventArgs) Handles GoButton.Click
+        Me.Hide()
+        GameMenu.Show()
+        Name1 = NameText.Text
+        Initialize.Name(Name1)
+        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
+        GameMenu.Cursor = cursB
+    End Sub
+
+    Private Sub GoButton_MouseEnter(sender As Object, e As EventArgs) Handles GoButton.MouseEnter
+        GoButton.ForeColor = Color.Snow
+    End Sub
+
+    Private Sub GoButton_MouseHover(sender As Object, e As EventArgs) Handles GoButton.MouseHover
+        GoButton.ForeColor = Color.Snow
+    End Sub
+
+    Private Sub GoButton_MouseLeave(sender As Object, e As EventArgs) Handles GoButton.MouseLeave
+        GoButton.ForeColor = Color.Gold
+    End Sub
+
+    ''' <summary>
+    ''' This form-level handler sees Enter only because KeyPreview is True in the designer.
+    ''' </summary>
+    Private Sub Name_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            GoButton.PerformClick()
+        End If
+    End Sub
+
+    Private Sub Name_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        GameSettings.AxWindowsMediaPlayer1.BeginInit()
+        ' Loop mode is set on the player in the settings form, so the music keeps playing across
+        ' screens.
+        GameSettings.AxWindowsMediaPlayer1.settings.setMode("loop", True)
+        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
+        Me.Cursor = cursB
+        ' The integer 0 is converted to the text "0".
+        Game.ScoreNumber.Text = 0
+        Highscore.AddNameScore()
+    End Sub
+
+    Private Sub NameText_TextChanged(sender As Object, e As EventArgs) Handles NameText.TextChanged
+        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
+        Me.Cursor = cursB
+        ' At 31 characters the whole name is cleared, not trimmed. Clearing it raises TextChanged
+        ' again with length 0, which passes the check.
+        If NameText.Text.Length > 30 Then
+            MessageBox.Show("Too many characters!", "Error!")
+            NameText.Text = ""
+        End If
+    End Sub
+
+    Private Sub NameText_MouseEnter(sender As Object, e As EventArgs) Handles NameText.MouseEnter
+        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
+        Me.Cursor = cursB
+    End Sub
+
+    Private Sub NameText_MouseHover(sender As Object, e As EventArgs) Handles NameText.MouseHover
+        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
+        Me.Cursor = cursB
+    End Sub
+
+End Class

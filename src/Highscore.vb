@@ -1,0 +1,168 @@
+Imports System.ComponentModel
+
+Public Class Highscore
+    ''' <summary>
+    ''' UpdateHighScore fills these, and AddNameScore copies them back into the settings.
+    ''' </summary>
+    Dim SortedNamesStringArray()
+    Dim SortedScoresStringArray()
+
+    Private Sub MenuButton_Click(sender As Object, e As EventArgs) Handles MenuButton.Click
+        Me.Hide()
+        GameMenu.Show()
+
+        'Set the custom cursor to GameMenu from Highscore
+        Dim Size_of_cursor As New Cursor(My.Resources.nt_normal.Handle)
+        GameMenu.Cursor = Size_of_cursor
+
+    End Sub
+    'Mouse Enters Button
+
+    Private Sub MenuButton_MouseEnter(sender As Object, e As EventArgs) Handles MenuButton.MouseEnter
+        MenuButton.ForeColor = Color.Snow
+
+
+    End Sub
+
+
+    Private Sub MenuButton_MouseHover(sender As Object, e As EventArgs) Handles MenuButton.MouseHover
+
+        MenuButton.ForeColor = Color.Snow
+
+    End Sub
+
+
+    Private Sub MenuButton_MouseLeave(sender As Object, e As EventArgs) Handles MenuButton.MouseLeave
+        MenuButton.ForeColor = Color.Crimson
+
+
+    End Sub
+
+    Private Sub Highscore_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
+        AddNameScore()
+        Application.Exit()
+
+    End Sub
+
+    Sub UpdateHighScore(ByVal Names() As String, ByVal Scores2() As Integer)
+        Dim ScoresStringArray() As String = Array.ConvertAll(Scores2, Function(x) x.ToString())
+
+
+        Dim NewLines() As String = RichTextBox1.Lines
+        Dim NewLines2() As String = RichTextBox2.Lines
+
+        ' Even lines hold entries and odd lines the "_________" separators, so i = 18 shows entry
+        ' 9. The eleventh, lowest entry is never shown.
+        For i = 0 To 18 Step 2
+            NewLines(i) = Names(i / 2)
+            NewLines2(i) = ScoresStringArray(i / 2)
+        Next
+        RichTextBox1.Lines = NewLines
+        RichTextBox2.Lines = NewLines2
+        SortedNamesStringArray = Names
+        SortedScoresStringArray = ScoresStringArray
+
+    End Sub
+
+    Sub BubbleSort(ByVal Names() As String, ByVal Scores() As Integer)
+        Dim swap As Integer
+        Dim swap_1 As String
+
+        For x = Scores.Length - 1 To 1 Step -1
+            For y = 0 To x - 1
+                ' Strict less-than sorts highest first and leaves equal scores in their order.
+                ' Names move with their scores.
+                If Scores(y) < Scores(y + 1) Then
+                    swap = Scores(y)
+                    swap_1 = Names(y)
+                    Scores(y) = Scores(y + 1)
+                    Names(y) = Names(y + 1)
+                    Scores(y + 1) = swap
+                    Names(y + 1) = swap_1
+
+                End If
+            Next
+        Next
+        UpdateHighScore(Names, Scores)
+    End Sub
+
+    Sub AddNameScore()
+        ' An empty name or a zero score stores the "Dummy" entry with -99999, so the list still
+        ' grows by one before the lowest entry is dropped.
+        If GameName.NameText.Text <> "" And Game.ScoreNumber.Text <> "0" Then
+            My.Settings.HighscoreNames.Add(GameName.NameText.Text)
+            My.Settings.HighscoreScores.Add(Game.ScoreNumber.Text)
+        Else
+            My.Settings.HighscoreNames.Add("Dummy")
+            My.Settings.HighscoreScores.Add("-99999")
+        End If
+
+
+        BubbleSort(ConvertToStrArray(My.Settings.HighscoreNames.Count), ConvertToIntArray(My.Settings.HighscoreScores.Count))
+        For i = 0 To SortedNamesStringArray.Length - 1
+            My.Settings.HighscoreNames(i) = SortedNamesStringArray(i)
+            My.Settings.HighscoreScores(i) = SortedScoresStringArray(i)
+        Next
+        ' The sorted array always has 11 entries, so index 10 holds the lowest score. Removing it
+        ' keeps the top ten.
+        My.Settings.HighscoreNames.RemoveAt(10)
+        My.Settings.HighscoreScores.RemoveAt(10)
+
+    End Sub
+
+    Function ConvertToIntArray(ByVal Length As Integer)
+
+
+        ' Eleven slots pad a short stored list. Unfilled slots score -99999 and sort last.
+        Dim ScoresStringArray(10) As String
+        ScoresStringArray(0) = "-99999"
+        ScoresStringArray(1) = "-99999"
+        ScoresStringArray(2) = "-99999"
+        ScoresStringArray(3) = "-99999"
+        ScoresStringArray(4) = "-99999"
+        ScoresStringArray(5) = "-99999"
+        ScoresStringArray(6) = "-99999"
+        ScoresStringArray(7) = "-99999"
+        ScoresStringArray(8) = "-99999"
+        ScoresStringArray(9) = "-99999"
+        ScoresStringArray(10) = "-99999"
+
+        For i = 0 To Length - 1
+            ScoresStringArray(i) = My.Settings.HighscoreScores(i)
+        Next
+        Dim ScoresIntArray() As Integer = Array.ConvertAll(ScoresStringArray, Function(s) CInt(ConvertToInteger(s)))
+
+
+        Return ScoresIntArray
+    End Function
+    Function ConvertToStrArray(ByVal Length As Integer)
+        ' These filler names pair with the -99999 padding scores from ConvertToIntArray.
+        Dim ScoresStringArray(10) As String
+        ScoresStringArray(0) = "A"
+        ScoresStringArray(1) = "B"
+        ScoresStringArray(2) = "C"
+        ScoresStringArray(3) = "D"
+        ScoresStringArray(4) = "E"
+        ScoresStringArray(5) = "F"
+        ScoresStringArray(6) = "G"
+        ScoresStringArray(7) = "H"
+        ScoresStringArray(8) = "I"
+        ScoresStringArray(9) = "J"
+        ScoresStringArray(10) = "K"
+        For i = 0 To Length - 1
+            ScoresStringArray(i) = My.Settings.HighscoreNames(i)
+        Next
+
+        Return ScoresStringArray
+    End Function
+    Function ConvertToInteger(ByVal input As String)
+        Dim value As Integer = 0
+        ' Text that fails to parse leaves value at 0, so a bad stored score ranks as 0.
+        Integer.TryParse(input, value)
+
+        Return value
+
+
+    End Function
+
+End Class

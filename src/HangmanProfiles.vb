@@ -16,8 +16,8 @@ Module HangmanProfiles
         Scenarios(1) = "Killed squirrel"
         Scenarios(2) = "Burned own house"
         For i = 0 To Count - 1 Step 1
-            Names(i) = GetStatement(My.Resources.HangmanNames)
-            Scenarios(i) = GetStatement(My.Resources.HangmanScenarios)
+            Names(i) = Initialize.GetStatement(My.Resources.HangmanNames)
+            Scenarios(i) = Initialize.GetStatement(My.Resources.HangmanScenarios)
         Next
         ' Any other Count leaves "Local Court".
         If Count = 1 Then

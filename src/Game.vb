@@ -63,6 +63,7 @@ Public Class Game
     End Sub
 
     Private Sub Game_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If Initialize.Exiting Then Return Else Initialize.Exiting = True
         Highscore.AddNameScore()
         Application.Exit()
     End Sub

@@ -26,6 +26,7 @@ Public Class GameMenu
 
     Private Sub ExitButton_Click(sender As Object, e As EventArgs) Handles ExitButton.Click
         ' Scores are saved before Application.Exit ends the program.
+        Initialize.Exiting = True
         Highscore.AddNameScore()
         Application.Exit()
     End Sub
@@ -43,6 +44,7 @@ Public Class GameMenu
     ''' Closing the window takes the same path as the Exit button, so scores are saved either way.
     ''' </summary>
     Private Sub Title_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If Initialize.Exiting Then Return Else Initialize.Exiting = True
         Highscore.AddNameScore()
         Application.Exit()
     End Sub

@@ -20,8 +20,9 @@ Public Class GameSettings
     ''' Closing this form shuts the whole application down rather than returning to the menu.
     ''' </summary>
     Private Sub GameSettings_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        Application.Exit()
+        If Initialize.Exiting Then Return Else Initialize.Exiting = True
         Highscore.AddNameScore()
+        Application.Exit()
     End Sub
     Private Sub ResetButton_Click(sender As Object, e As EventArgs) Handles ResetButton.Click
         ' The label text is the countdown state. It starts as "In 3" from the designer, and only a

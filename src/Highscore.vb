@@ -39,6 +39,7 @@ Public Class Highscore
     End Sub
 
     Private Sub Highscore_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
+        If Initialize.Exiting Then Return Else Initialize.Exiting = True
         AddNameScore()
         Application.Exit()
 

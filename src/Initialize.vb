@@ -6,6 +6,7 @@ Imports System.IO
 ''' </summary>
 Module Initialize
     'The following module is used to load text in, show name in game, and initialize profiles.
+    Public Exiting As Boolean 'Set once the program starts to end, so the scores are stored and Exit is called once.
 
     Public Sub Name(ByVal Name1 As String) ' Alligns players name on label. 
         ' The same name is written to both forms so each shows it without reading it from the

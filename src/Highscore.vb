@@ -101,6 +101,11 @@ Public Class Highscore
 
         BubbleSort(ConvertToStrArray(My.Settings.HighscoreNames.Count), ConvertToIntArray(My.Settings.HighscoreScores.Count))
         For i = 0 To SortedNamesStringArray.Length - 1
+            ' A short stored list grows here to hold all eleven sorted entries, padding included.
+            If i = My.Settings.HighscoreNames.Count Then
+                My.Settings.HighscoreNames.Add("")
+                My.Settings.HighscoreScores.Add("")
+            End If
             My.Settings.HighscoreNames(i) = SortedNamesStringArray(i)
             My.Settings.HighscoreScores(i) = SortedScoresStringArray(i)
         Next

@@ -41,6 +41,14 @@ Public Class HighscoreTests
         Assert.Equal("A=9 B=8 D=7 E=6 F=5 G=4 H=3 I=2 C=0 J=-1", Table())
     End Sub
 
+    <Fact>
+    Sub ShortStoredListIsFilledUpToTen()
+        Keep({"A", "B", "C"}, {"3", "1", "2"})
+        Play("Sam", "5")
+        Forms.Highscore.AddNameScore()
+        Assert.Equal("Sam=5 A=3 C=2 B=1 E=-99999 F=-99999 G=-99999 H=-99999 I=-99999 J=-99999", Table())
+    End Sub
+
     <Theory>
     <InlineData("", "5")>
     <InlineData("Sam", "0")>
@@ -81,6 +89,7 @@ Public Class HighscoreTests
     <Theory>
     <InlineData("Exit button")>
     <InlineData("Settings window closed")>
+    <InlineData("Highscore window closed")>
     Sub LeavingStoresThePlayerOnceWithEveryScreenOpen(Way As String)
         Keep(Names, {"9", "8", "7", "6", "5", "4", "3", "2", "1", "0"})
         Play("Sam", "4")
@@ -89,7 +98,13 @@ Public Class HighscoreTests
         Forms.GameSettings.Show()
         Forms.GameMenu.Show()
         Try
-            If Way = "Exit button" Then Forms.GameMenu.ExitButton.PerformClick() Else Forms.GameSettings.Close()
+            If Way = "Exit button" Then
+                Forms.GameMenu.ExitButton.PerformClick()
+            ElseIf Way = "Settings window closed" Then
+                Forms.GameSettings.Close()
+            Else
+                Forms.Highscore.Close()
+            End If
         Finally
             ' The next tests run in this same process: let them end and show screens again, and
             ' drain the quit message that Exit posts so that their message boxes still wait.

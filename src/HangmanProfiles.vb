@@ -75,9 +75,9 @@ Module HangmanProfiles
         FileReader1.Dispose()
         FileReader1.Close()
         Randomize()
-        ' Assigning to Integer rounds, so Count 5 and Rnd 0.95 give 5.75, rounded to 6, and the
-        ' next line steps it back to 5.
-        Rando = Rnd() * Count + 1
+        ' Int drops the fraction, so each line from 1 to Count is equally likely: Count 5 and Rnd
+        ' 0.95 give Int(4.75) + 1 = 5. Only empty input (Count 0) needs the step back.
+        Rando = Int(Rnd() * Count) + 1
         If Rando > Count Then Rando -= 1
         Dim m As Integer = 0
         ' Keeps the last of Rando lines read; empty input gives Rando 0 and the default text.

@@ -44,13 +44,13 @@ Module Initialize
         ' Randomize reseeds from the system timer on every call, so each pick starts a fresh
         ' sequence.
         Randomize() 'Seeds the random number generator.
-        ' Rnd() gives a value from 0 up to but not including 1, so this lies in [1,
-        ' TotalStatements + 1), and assigning it to an Integer rounds it to the nearest whole
-        ' number. With 4 lines, Rnd() = 0.9 gives 0.9 * 4 + 1 = 4.6, which rounds to 5.
-        SelectedStatement = Rnd() * TotalStatements + 1 'Picks random and alots id to that variable SelectedStatement. Total statements is +1 to count every index.
+        ' Rnd() gives a value from 0 up to but not including 1, and Int drops the fraction, so
+        ' each whole number from 1 to TotalStatements is equally likely. With 4 lines, Rnd() =
+        ' 0.9 gives Int(3.6) + 1 = 4.
+        SelectedStatement = Int(Rnd() * TotalStatements) + 1 'Picks random and alots id to that variable SelectedStatement. Total statements is +1 to count every index.
 
-        ' Rounding can land one past the last line, as in the 5 above. Pulling it back to
-        ' TotalStatements keeps the pick on a real line. With no lines at all the pick becomes 0.
+        ' Only with no lines at all does the pick (1) land past the last line; pulling it back
+        ' makes it 0.
         If SelectedStatement > TotalStatements Then SelectedStatement -= 1 'If the total value of SelectedStatements is greater than total statements minus 1. Then fix it to minus 1. 
         ' SelectedStatement is 1-based, so the loop reads that many lines and strText keeps the
         ' last one read. When it is 0 the loop never runs and the "This is an error" text is

@@ -51,6 +51,14 @@ Public Class GameTests
         Assert.True(Forms.Game.GameStarted)
     End Sub
 
+    <Fact>
+    Sub EachLineIsPickedAsOftenAsTheOther()
+        For Each Pick In New Func(Of String, Object)() {AddressOf Initialize.GetStatement, AddressOf HangmanProfiles.GetStatement}
+            Dim Firsts = Enumerable.Range(0, 4000).Count(Function(i) CStr(Pick("A" & vbLf & "B")) = "A")
+            Assert.InRange(Firsts, 1500, 2500)
+        Next
+    End Sub
+
     <Theory>
     <InlineData(1, "He_WinMessage", "1")>
     <InlineData(3, "They_WinMessage", "3")>

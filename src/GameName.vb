@@ -3,6 +3,10 @@ Public Class GameName
     ''' Name entry screen. Go or Enter passes the name on and opens the main menu.
     ''' </summary>
     Dim Name1 As String
+    ' Made once: typing and mouse moves over the name box reuse this cursor, and the icon is
+    ' kept so that the handle the cursor draws from stays valid.
+    Dim NormalIcon As Icon = My.Resources.nt_normal
+    Dim NormalCursor As New Cursor(NormalIcon.Handle)
     Private Sub GoButton_Click(sender As Object, e As EventArgs) Handles GoButton.Click
         Me.Hide()
         GameMenu.Show()
@@ -46,7 +50,7 @@ Public Class GameName
     End Sub
 
     Private Sub NameText_TextChanged(sender As Object, e As EventArgs) Handles NameText.TextChanged
-        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
+        Dim cursB = NormalCursor
         Me.Cursor = cursB
         ' At 31 characters the whole name is cleared, not trimmed. Clearing it raises TextChanged
         ' again with length 0, which passes the check.
@@ -57,12 +61,12 @@ Public Class GameName
     End Sub
 
     Private Sub NameText_MouseEnter(sender As Object, e As EventArgs) Handles NameText.MouseEnter
-        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
+        Dim cursB = NormalCursor
         Me.Cursor = cursB
     End Sub
 
     Private Sub NameText_MouseHover(sender As Object, e As EventArgs) Handles NameText.MouseHover
-        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
+        Dim cursB = NormalCursor
         Me.Cursor = cursB
     End Sub
 

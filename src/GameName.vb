@@ -49,6 +49,15 @@ Public Class GameName
         Highscore.AddNameScore()
     End Sub
 
+    ''' <summary>
+    ''' After a reset the other screens are only hidden and would keep the program running, so
+    ''' closing this screen ends it, as closing any other screen does.
+    ''' </summary>
+    Private Sub Name_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If Initialize.Exiting Then Return Else Initialize.Exiting = True
+        Application.Exit()
+    End Sub
+
     Private Sub NameText_TextChanged(sender As Object, e As EventArgs) Handles NameText.TextChanged
         Dim cursB = NormalCursor
         Me.Cursor = cursB

@@ -1,3 +1,5 @@
+Imports Hangman_Major
+
 Public Class NameScreenTests
     <Fact>
     Sub EnteredNameReachesTheMenuAndTheGameScreen()
@@ -14,5 +16,22 @@ Public Class NameScreenTests
         Dim Said = Answer(Sub() Forms.GameName.NameText.Text = New String("a"c, 31))
         Assert.Equal({"Error!: Too many characters!"}, Said)
         Assert.Equal("", Forms.GameName.NameText.Text)
+    End Sub
+
+    <Fact>
+    Sub ClosingTheNameScreenAfterAResetEndsTheProgram()
+        Forms.GameMenu.Show()
+        Forms.GameMenu.SettingButton.PerformClick()
+        For i = 1 To 3
+            Forms.GameSettings.ResetButton.PerformClick()
+        Next
+        Try
+            Forms.GameName.Close()
+        Finally
+            ' Let the next tests show screens again, and drain the quit message that Exit posts.
+            Initialize.Exiting = False
+            Application.DoEvents()
+        End Try
+        Assert.Empty(Application.OpenForms)
     End Sub
 End Class

@@ -97,20 +97,15 @@ Public Class HighscoreTests
         Forms.Highscore.Show()
         Forms.GameSettings.Show()
         Forms.GameMenu.Show()
-        Try
-            If Way = "Exit button" Then
-                Forms.GameMenu.ExitButton.PerformClick()
-            ElseIf Way = "Settings window closed" Then
-                Forms.GameSettings.Close()
-            Else
-                Forms.Highscore.Close()
-            End If
-        Finally
-            ' The next tests run in this same process: let them end and show screens again, and
-            ' drain the quit message that Exit posts so that their message boxes still wait.
-            Initialize.Exiting = False
-            Application.DoEvents()
-        End Try
+        EndProgram(Sub()
+                       If Way = "Exit button" Then
+                           Forms.GameMenu.ExitButton.PerformClick()
+                       ElseIf Way = "Settings window closed" Then
+                           Forms.GameSettings.Close()
+                       Else
+                           Forms.Highscore.Close()
+                       End If
+                   End Sub)
         Assert.Equal("A=9 B=8 C=7 D=6 E=5 F=4 Sam=4 G=3 H=2 I=1", Table())
     End Sub
 End Class

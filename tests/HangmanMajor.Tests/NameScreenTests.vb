@@ -1,5 +1,3 @@
-Imports Hangman_Major
-
 Public Class NameScreenTests
     <Fact>
     Sub EnteredNameReachesTheMenuAndTheGameScreen()
@@ -25,13 +23,7 @@ Public Class NameScreenTests
         For i = 1 To 3
             Forms.GameSettings.ResetButton.PerformClick()
         Next
-        Try
-            Forms.GameName.Close()
-        Finally
-            ' Let the next tests show screens again, and drain the quit message that Exit posts.
-            Initialize.Exiting = False
-            Application.DoEvents()
-        End Try
+        EndProgram(Sub() Forms.GameName.Close())
         Assert.Empty(Application.OpenForms)
     End Sub
 End Class

@@ -20,6 +20,20 @@ Module Screens
     End Sub
 
     ''' <summary>
+    ''' Runs Action, which ends the program. The next tests run in this same process: let them end
+    ''' it and show screens again, and drain the quit message that Exit posts so that their message
+    ''' boxes still wait.
+    ''' </summary>
+    Sub EndProgram(Action As Action)
+        Try
+            Action()
+        Finally
+            Initialize.Exiting = False
+            Application.DoEvents()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Runs Action, closing each message box it shows; WhileShown runs while the box is up.
     ''' Returns "caption: text" for each box.
     ''' </summary>

@@ -58,8 +58,7 @@ Public Class Game
     Private Sub MenuButton_Click(sender As Object, e As EventArgs) Handles MenuButton.Click
         Me.Hide()
         GameMenu.Show()
-        Dim c As New Cursor(My.Resources.nt_normal.Handle)
-        GameMenu.Cursor = c
+        GameMenu.Cursor = New Cursor(My.Resources.nt_normal.Handle)
     End Sub
 
     Private Sub Game_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

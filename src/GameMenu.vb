@@ -9,8 +9,7 @@ Public Class GameMenu
         Game.Show()
         Game.TextBox1.Focus()
         ' The cursor is set on the target form each time it is opened.
-        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
-        Game.Cursor = cursB
+        Game.Cursor = New Cursor(My.Resources.nt_normal.Handle)
     End Sub
     Private Sub PlayButton_MouseEnter(sender As Object, e As EventArgs) Handles PlayButton.MouseEnter
         ' MouseEnter and MouseHover both set Snow, and MouseLeave restores Black, the colour set
@@ -55,8 +54,7 @@ Public Class GameMenu
         GameSettings.ResetLabel.Text = "In 3"
         Me.Hide()
         GameSettings.Show()
-        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
-        GameSettings.Cursor = cursB
+        GameSettings.Cursor = New Cursor(My.Resources.nt_normal.Handle)
     End Sub
     Private Sub SettingButton_MouseEnter(sender As Object, e As EventArgs) Handles SettingButton.MouseEnter
         SettingButton.ForeColor = Color.Snow
@@ -71,8 +69,7 @@ Public Class GameMenu
     Private Sub HighScoreButton_Click(sender As Object, e As EventArgs) Handles HighScoreButton.Click
         Me.Hide()
         Highscore.Show()
-        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
-        Highscore.Cursor = cursB
+        Highscore.Cursor = New Cursor(My.Resources.nt_normal.Handle)
     End Sub
     Private Sub HighScoreButton_MouseEnter(sender As Object, e As EventArgs) Handles HighScoreButton.MouseEnter
         HighScoreButton.ForeColor = Color.Snow
@@ -85,8 +82,7 @@ Public Class GameMenu
     End Sub
 
     Private Sub GameMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim cursD = New Cursor(My.Resources.nt_normal.Handle)
-        Me.Cursor = cursD
+        Me.Cursor = New Cursor(My.Resources.nt_normal.Handle)
     End Sub
 
     Private Sub Form1_Click(sender As Object, e As EventArgs) Handles MyBase.Click

@@ -12,8 +12,7 @@ Public Class GameName
         GameMenu.Show()
         Name1 = NameText.Text
         Initialize.Name(Name1)
-        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
-        GameMenu.Cursor = cursB
+        GameMenu.Cursor = New Cursor(My.Resources.nt_normal.Handle)
     End Sub
 
     Private Sub GoButton_MouseEnter(sender As Object, e As EventArgs) Handles GoButton.MouseEnter
@@ -42,8 +41,7 @@ Public Class GameName
         ' Loop mode is set on the player in the settings form, so the music keeps playing across
         ' screens.
         GameSettings.AxWindowsMediaPlayer1.settings.setMode("loop", True)
-        Dim cursB = New Cursor(My.Resources.nt_normal.Handle)
-        Me.Cursor = cursB
+        Me.Cursor = New Cursor(My.Resources.nt_normal.Handle)
         ' The integer 0 is converted to the text "0".
         Game.ScoreNumber.Text = 0
         Highscore.AddNameScore()
@@ -59,8 +57,7 @@ Public Class GameName
     End Sub
 
     Private Sub NameText_TextChanged(sender As Object, e As EventArgs) Handles NameText.TextChanged
-        Dim cursB = NormalCursor
-        Me.Cursor = cursB
+        Me.Cursor = NormalCursor
         ' At 31 characters the whole name is cleared, not trimmed. Clearing it raises TextChanged
         ' again with length 0, which passes the check.
         If NameText.Text.Length > 30 Then
@@ -70,13 +67,11 @@ Public Class GameName
     End Sub
 
     Private Sub NameText_MouseEnter(sender As Object, e As EventArgs) Handles NameText.MouseEnter
-        Dim cursB = NormalCursor
-        Me.Cursor = cursB
+        Me.Cursor = NormalCursor
     End Sub
 
     Private Sub NameText_MouseHover(sender As Object, e As EventArgs) Handles NameText.MouseHover
-        Dim cursB = NormalCursor
-        Me.Cursor = cursB
+        Me.Cursor = NormalCursor
     End Sub
 
 End Class

@@ -4,8 +4,7 @@ Public Class GameSettings
         ' again.
         Me.Hide()
         GameMenu.Show()
-        Dim c As New Cursor(My.Resources.nt_normal.Handle)
-        GameMenu.Cursor = c
+        GameMenu.Cursor = New Cursor(My.Resources.nt_normal.Handle)
     End Sub
     Private Sub MenuButton_MouseEnter(sender As Object, e As EventArgs) Handles MenuButton.MouseEnter
         MenuButton.ForeColor = Color.Crimson

@@ -12,8 +12,7 @@ Public Class Highscore
         GameMenu.Show()
 
         'Set the custom cursor to GameMenu from Highscore
-        Dim Size_of_cursor As New Cursor(My.Resources.nt_normal.Handle)
-        GameMenu.Cursor = Size_of_cursor
+        GameMenu.Cursor = New Cursor(My.Resources.nt_normal.Handle)
 
     End Sub
     'Mouse Enters Button

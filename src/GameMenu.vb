@@ -42,7 +42,7 @@ Public Class GameMenu
     ''' <summary>
     ''' Closing the window takes the same path as the Exit button, so scores are saved either way.
     ''' </summary>
-    Private Sub Title_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub GameMenu_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If Initialize.Exiting Then Return Else Initialize.Exiting = True
         Highscore.AddNameScore()
         Application.Exit()
@@ -85,7 +85,7 @@ Public Class GameMenu
         Me.Cursor = New Cursor(My.Resources.nt_normal.Handle)
     End Sub
 
-    Private Sub Form1_Click(sender As Object, e As EventArgs) Handles MyBase.Click
+    Private Sub GameMenu_Click(sender As Object, e As EventArgs) Handles MyBase.Click
 
     End Sub
 End Class

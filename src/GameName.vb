@@ -30,13 +30,13 @@ Public Class GameName
     ''' <summary>
     ''' This form-level handler sees Enter only because KeyPreview is True in the designer.
     ''' </summary>
-    Private Sub Name_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub GameName_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
             GoButton.PerformClick()
         End If
     End Sub
 
-    Private Sub Name_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub GameName_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         GameSettings.AxWindowsMediaPlayer1.BeginInit()
         ' Loop mode is set on the player in the settings form, so the music keeps playing across
         ' screens.
@@ -51,7 +51,7 @@ Public Class GameName
     ''' After a reset the other screens are only hidden and would keep the program running, so
     ''' closing this screen ends it, as closing any other screen does.
     ''' </summary>
-    Private Sub Name_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub GameName_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If Initialize.Exiting Then Return Else Initialize.Exiting = True
         Application.Exit()
     End Sub

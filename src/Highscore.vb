@@ -44,41 +44,41 @@ Public Class Highscore
 
     End Sub
 
-    Sub UpdateHighScore(ByVal Names() As String, ByVal Scores2() As Integer)
-        Dim ScoresStringArray() As String = Array.ConvertAll(Scores2, Function(x) x.ToString())
+    Sub UpdateHighScore(ByVal Names() As String, ByVal Scores() As Integer)
+        Dim ScoresStringArray() As String = Array.ConvertAll(Scores, Function(x) x.ToString())
 
 
-        Dim NewLines() As String = RichTextBox1.Lines
-        Dim NewLines2() As String = RichTextBox2.Lines
+        Dim NameLines() As String = RichTextBox1.Lines
+        Dim ScoreLines() As String = RichTextBox2.Lines
 
         ' Even lines hold entries and odd lines the "_________" separators, so i = 18 shows entry
         ' 9. The eleventh, lowest entry is never shown.
         For i = 0 To 18 Step 2
-            NewLines(i) = Names(i / 2)
-            NewLines2(i) = ScoresStringArray(i / 2)
+            NameLines(i) = Names(i / 2)
+            ScoreLines(i) = ScoresStringArray(i / 2)
         Next
-        RichTextBox1.Lines = NewLines
-        RichTextBox2.Lines = NewLines2
+        RichTextBox1.Lines = NameLines
+        RichTextBox2.Lines = ScoreLines
         SortedNamesStringArray = Names
         SortedScoresStringArray = ScoresStringArray
 
     End Sub
 
     Sub BubbleSort(ByVal Names() As String, ByVal Scores() As Integer)
-        Dim swap As Integer
-        Dim swap_1 As String
+        Dim SwapScore As Integer
+        Dim SwapName As String
 
         For x = Scores.Length - 1 To 1 Step -1
             For y = 0 To x - 1
                 ' Strict less-than sorts highest first and leaves equal scores in their order.
                 ' Names move with their scores.
                 If Scores(y) < Scores(y + 1) Then
-                    swap = Scores(y)
-                    swap_1 = Names(y)
+                    SwapScore = Scores(y)
+                    SwapName = Names(y)
                     Scores(y) = Scores(y + 1)
                     Names(y) = Names(y + 1)
-                    Scores(y + 1) = swap
-                    Names(y + 1) = swap_1
+                    Scores(y + 1) = SwapScore
+                    Names(y + 1) = SwapName
 
                 End If
             Next
@@ -142,23 +142,23 @@ Public Class Highscore
     End Function
     Function ConvertToStrArray(ByVal Length As Integer)
         ' These filler names pair with the -99999 padding scores from ConvertToIntArray.
-        Dim ScoresStringArray(10) As String
-        ScoresStringArray(0) = "A"
-        ScoresStringArray(1) = "B"
-        ScoresStringArray(2) = "C"
-        ScoresStringArray(3) = "D"
-        ScoresStringArray(4) = "E"
-        ScoresStringArray(5) = "F"
-        ScoresStringArray(6) = "G"
-        ScoresStringArray(7) = "H"
-        ScoresStringArray(8) = "I"
-        ScoresStringArray(9) = "J"
-        ScoresStringArray(10) = "K"
+        Dim NamesStringArray(10) As String
+        NamesStringArray(0) = "A"
+        NamesStringArray(1) = "B"
+        NamesStringArray(2) = "C"
+        NamesStringArray(3) = "D"
+        NamesStringArray(4) = "E"
+        NamesStringArray(5) = "F"
+        NamesStringArray(6) = "G"
+        NamesStringArray(7) = "H"
+        NamesStringArray(8) = "I"
+        NamesStringArray(9) = "J"
+        NamesStringArray(10) = "K"
         For i = 0 To Length - 1
-            ScoresStringArray(i) = My.Settings.HighscoreNames(i)
+            NamesStringArray(i) = My.Settings.HighscoreNames(i)
         Next
 
-        Return ScoresStringArray
+        Return NamesStringArray
     End Function
     Function ConvertToInteger(ByVal input As String)
         Dim value As Integer = 0

@@ -59,30 +59,31 @@ Module HangmanProfiles
     ''' <summary>
     ''' Selects a random scenario or profile
     ''' </summary>
-    ''' <param name="Array">The name of the list that holds the statement</param>
+    ''' <param name="Statements">The text that holds the statements, one a line</param>
     ''' <returns>A randomly selected name or scenario</returns>
-    Function GetStatement(ByVal Array As String)
+    Function GetStatement(ByVal Statements As String)
         Dim ChosenStatement As String = "This is an error"
-        Dim FileReader1 As New IO.StringReader(Array)
-        Dim FileReader2 As New IO.StringReader(Array)
-        Dim Count, Rando As Integer
+        Dim CountReader As New IO.StringReader(Statements)
+        Dim PickReader As New IO.StringReader(Statements)
+        Dim Count, ChosenIndex As Integer
         Count = 0
         ' This reader only counts lines; the second one starts fresh for the pick.
-        While FileReader1.Peek <> -1
-            FileReader1.ReadLine()
+        While CountReader.Peek <> -1
+            CountReader.ReadLine()
             Count += 1
         End While
-        FileReader1.Dispose()
-        FileReader1.Close()
+        CountReader.Dispose()
+        CountReader.Close()
         Randomize()
         ' Int drops the fraction, so each line from 1 to Count is equally likely: Count 5 and Rnd
         ' 0.95 give Int(4.75) + 1 = 5. Only empty input (Count 0) needs the step back.
-        Rando = Int(Rnd() * Count) + 1
-        If Rando > Count Then Rando -= 1
+        ChosenIndex = Int(Rnd() * Count) + 1
+        If ChosenIndex > Count Then ChosenIndex -= 1
         Dim m As Integer = 0
-        ' Keeps the last of Rando lines read; empty input gives Rando 0 and the default text.
-        While Not m = Rando
-            ChosenStatement = FileReader2.ReadLine
+        ' Keeps the last of ChosenIndex lines read; empty input gives ChosenIndex 0 and the default
+        ' text.
+        While Not m = ChosenIndex
+            ChosenStatement = PickReader.ReadLine
             m += 1
         End While
         Return ChosenStatement

@@ -8,27 +8,27 @@ Module Initialize
     'The following module is used to load text in, show name in game, and initialize profiles.
     Public Exiting As Boolean 'Set once the program starts to end, so the scores are stored and Exit is called once.
 
-    Public Sub Name(ByVal Name1 As String) ' Alligns players name on label. 
+    Public Sub Name(ByVal PlayerName As String) ' Alligns players name on label. 
         ' The same name is written to both forms so each shows it without reading it from the
         ' other.
-        Game.NameLabel.Text = Name1
-        GameMenu.NameLabel.Text = Name1
+        Game.NameLabel.Text = PlayerName
+        GameMenu.NameLabel.Text = PlayerName
     End Sub
     ''' <summary>
-    ''' Returns one randomly chosen line from the multi-line text in Array. No return type is
-    ''' declared, so the line comes back typed as Object.
+    ''' Returns one randomly chosen line from the multi-line text in Statements. No return type
+    ''' is declared, so the line comes back typed as Object.
     ''' </summary>
-    Public Function GetStatement(ByVal Array As String) 'Where is load word from the text.
+    Public Function GetStatement(ByVal Statements As String) 'Where is load word from the text.
         Dim strText As String = "This is an error" 'Sets Error String.
         Dim TotalStatements As Integer 'Sets total of statement amount.
         Dim SelectedStatement As Integer 'The selected statement.
         Dim FreeIndex As Integer 'Next index that comes from the selected statement.
         ' Passing Nothing makes the StringReader constructor throw, so the caller must supply
         ' text, though it may be empty.
-        Dim strLib As New StringReader(Array) 'Read text.
+        Dim strLib As New StringReader(Statements) 'Read text.
         ' A second reader over the same text is needed because the counting pass uses up the first
         ' one, and a StringReader cannot be rewound.
-        Dim strLib2 As New StringReader(Array) 'Read text again.
+        Dim strLib2 As New StringReader(Statements) 'Read text again.
         TotalStatements = 0 'Set to zero.
         FreeIndex = 0 'Set to zero.
         ' Each ReadLine call counts one line, blank lines included. A final line break with

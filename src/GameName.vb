@@ -1,8 +1,7 @@
+''' <summary>
+''' Name entry screen. Go or Enter passes the name on and opens the main menu.
+''' </summary>
 Public Class GameName
-    ''' <summary>
-    ''' Name entry screen. Go or Enter passes the name on and opens the main menu.
-    ''' </summary>
-    Dim Name1 As String
     ' Made once: typing and mouse moves over the name box reuse this cursor, and the icon is
     ' kept so that the handle the cursor draws from stays valid.
     Dim NormalIcon As Icon = My.Resources.nt_normal
@@ -10,8 +9,7 @@ Public Class GameName
     Private Sub GoButton_Click(sender As Object, e As EventArgs) Handles GoButton.Click
         Me.Hide()
         GameMenu.Show()
-        Name1 = NameText.Text
-        Initialize.Name(Name1)
+        Initialize.Name(NameText.Text)
         GameMenu.Cursor = New Cursor(My.Resources.nt_normal.Handle)
     End Sub
 

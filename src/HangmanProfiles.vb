@@ -15,7 +15,7 @@ Module HangmanProfiles
         Scenarios(0) = "Stole rice"
         Scenarios(1) = "Killed squirrel"
         Scenarios(2) = "Burned own house"
-        For i = 0 To Count - 1 Step 1
+        For i = 0 To Count - 1
             Names(i) = Initialize.GetStatement(My.Resources.HangmanNames)
             Scenarios(i) = Initialize.GetStatement(My.Resources.HangmanScenarios)
         Next
@@ -41,7 +41,7 @@ Module HangmanProfiles
         Dim TrialInfo() As String = {"", "", "", "", "", "", "", "", "", "", "", "", ""}
         TrialInfo(0) = "Court: " & Court
         TrialInfo(2) = "Hangman: "
-        For i = 0 To Count - 1 Step 1
+        For i = 0 To Count - 1
             TrialInfo(2) += Names(i)
             If i <> Count - 1 Then
                 TrialInfo(2) += ", "
@@ -50,8 +50,8 @@ Module HangmanProfiles
         TrialInfo(4) = "Profiles:"
         ' For Count 3, n takes 6, 9, 12, so n / 3 - 2 gives 0, 1, 2, with a blank line before each
         ' profile.
-        For n As Integer = 6 To ((Count + 1) * 3) Step 3
-            TrialInfo(n) = (Names(n / 3 - 2) & ": " & Scenarios(n / 3 - 2))
+        For n As Integer = 6 To (Count + 1) * 3 Step 3
+            TrialInfo(n) = Names(n / 3 - 2) & ": " & Scenarios(n / 3 - 2)
         Next
         Game.TrialInfo.Lines = TrialInfo
     End Sub

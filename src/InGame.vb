@@ -69,7 +69,7 @@ Module InGame
                 Game.WrongGuesses.Text = Game.WrongGuesses.Text + " " + WrongGuessesText
 
             End If
-            WrongTries = (WrongTries + 1)
+            WrongTries = WrongTries + 1
             ' The counter is raised first, so picture N+1 shows after N wrong tries (1 gives
             ' Man_2, 6 gives Man_7).
             ChangeCostumeWhenLosing(WrongTries)

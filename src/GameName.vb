@@ -2,8 +2,8 @@
 ''' Name entry screen. Go or Enter passes the name on and opens the main menu.
 ''' </summary>
 Public Class GameName
-    ' Made once: typing and mouse moves over the name box reuse this cursor, and the icon is
-    ' kept so that the handle the cursor draws from stays valid.
+    ' Made once: the screen's load, typing and mouse moves over the name box reuse this cursor,
+    ' and the icon is kept so that the handle the cursor draws from stays valid.
     Dim NormalIcon As Icon = My.Resources.nt_normal
     Dim NormalCursor As New Cursor(NormalIcon.Handle)
     Private Sub GoButton_Click(sender As Object, e As EventArgs) Handles GoButton.Click
@@ -39,7 +39,7 @@ Public Class GameName
         ' Loop mode is set on the player in the settings form, so the music keeps playing across
         ' screens.
         GameSettings.AxWindowsMediaPlayer1.settings.setMode("loop", True)
-        Me.Cursor = New Cursor(My.Resources.nt_normal.Handle)
+        Me.Cursor = NormalCursor
         ' The integer 0 is converted to the text "0".
         Game.ScoreNumber.Text = 0
         Highscore.AddNameScore()
